@@ -1,0 +1,16 @@
+Imports System
+Imports System.Collections
+
+''' <summary>
+''' Compare uses late binding, so both arguments must support &gt; at run time.
+''' </summary>
+Public Class ComparerClass
+    Implements IComparer
+
+
+    Function Compare(ByVal x As Object, ByVal y As Object) As Integer _
+       Implements IComparer.Compare
+        Return (x > y)
+    End Function
+
+End Class
