@@ -10,7 +10,7 @@ Public Class ComparerClass
 
     Function Compare(ByVal x As Object, ByVal y As Object) As Integer _
        Implements IComparer.Compare
-        Return (x > y)
+        Return If(x > y, 1, If(y > x, -1, 0))
     End Function
 
 End Class

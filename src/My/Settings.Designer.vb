@@ -36,9 +36,9 @@ Namespace My
         
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Property LastOpenFolder() As Single
+        Public Property LastOpenFolder() As String
             Get
-                Return CType(Me("LastOpenFolder"),Single)
+                Return CType(Me("LastOpenFolder"),String)
             End Get
             Set
                 Me("LastOpenFolder") = value
