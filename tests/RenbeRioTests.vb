@@ -20,12 +20,12 @@ Public Class RenbeRioTests
     End Sub
 
     Private Shared Function Spoken(ByVal form As MainForm, ByVal text As String) As String
-        Dim console As TextWriter = System.Console.Out
+        Dim previous As TextWriter = Console.Out
         Dim out As New StringWriter()
-        System.Console.SetOut(out)
+        Console.SetOut(out)
         form.TextBox1.Text = text
         form.SpeakButton.PerformClick()
-        System.Console.SetOut(console)
+        Console.SetOut(previous)
         Return out.ToString()
     End Function
 
