@@ -40,7 +40,7 @@ Partial Class Form1
         'PictureBox1
         '
         Me.PictureBox1.BackColor = System.Drawing.Color.Transparent
-        Me.PictureBox1.BackgroundImage = My.Resources.Resources._22
+        Me.PictureBox1.BackgroundImage = My.Resources.Resources.UpperBanner
         Me.PictureBox1.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
         Me.PictureBox1.Cursor = System.Windows.Forms.Cursors.Hand
         Me.PictureBox1.Location = New System.Drawing.Point(-1, 89)
@@ -62,7 +62,7 @@ Partial Class Form1
         'PictureBox3
         '
         Me.PictureBox3.BackColor = System.Drawing.Color.Transparent
-        Me.PictureBox3.BackgroundImage = My.Resources.Resources.e3093a414ca003e28d3da3f1429096e5
+        Me.PictureBox3.BackgroundImage = My.Resources.Resources.SplashHeader
         Me.PictureBox3.Location = New System.Drawing.Point(-1, -1)
         Me.PictureBox3.Name = "PictureBox3"
         Me.PictureBox3.Size = New System.Drawing.Size(381, 93)
@@ -94,7 +94,7 @@ Partial Class Form1
         'PictureBox4
         '
         Me.PictureBox4.BackColor = System.Drawing.Color.Transparent
-        Me.PictureBox4.BackgroundImage = My.Resources.Resources._24
+        Me.PictureBox4.BackgroundImage = My.Resources.Resources.LowerBanner
         Me.PictureBox4.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
         Me.PictureBox4.Cursor = System.Windows.Forms.Cursors.Hand
         Me.PictureBox4.Location = New System.Drawing.Point(0, 276)
@@ -107,7 +107,7 @@ Partial Class Form1
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.BackgroundImage = My.Resources.Resources._55
+        Me.BackgroundImage = My.Resources.Resources.SplashBackground
         Me.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
         Me.ClientSize = New System.Drawing.Size(376, 520)
         Me.Controls.Add(Me.PictureBox4)

@@ -18,21 +18,21 @@ Namespace My.Resources
             End Get
         End Property
 
-        Friend ReadOnly Property _22() As System.Drawing.Bitmap
+        Friend ReadOnly Property UpperBanner() As System.Drawing.Bitmap
             Get
-                Return CType(ResourceManager.GetObject("_22"), System.Drawing.Bitmap)
+                Return CType(ResourceManager.GetObject("UpperBanner"), System.Drawing.Bitmap)
             End Get
         End Property
 
-        Friend ReadOnly Property _24() As System.Drawing.Bitmap
+        Friend ReadOnly Property LowerBanner() As System.Drawing.Bitmap
             Get
-                Return CType(ResourceManager.GetObject("_24"), System.Drawing.Bitmap)
+                Return CType(ResourceManager.GetObject("LowerBanner"), System.Drawing.Bitmap)
             End Get
         End Property
 
-        Friend ReadOnly Property _55() As System.Drawing.Bitmap
+        Friend ReadOnly Property SplashBackground() As System.Drawing.Bitmap
             Get
-                Return CType(ResourceManager.GetObject("_55"), System.Drawing.Bitmap)
+                Return CType(ResourceManager.GetObject("SplashBackground"), System.Drawing.Bitmap)
             End Get
         End Property
 
@@ -42,9 +42,9 @@ Namespace My.Resources
             End Get
         End Property
 
-        Friend ReadOnly Property e3093a414ca003e28d3da3f1429096e5() As System.Drawing.Bitmap
+        Friend ReadOnly Property SplashHeader() As System.Drawing.Bitmap
             Get
-                Return CType(ResourceManager.GetObject("e3093a414ca003e28d3da3f1429096e5"), System.Drawing.Bitmap)
+                Return CType(ResourceManager.GetObject("SplashHeader"), System.Drawing.Bitmap)
             End Get
         End Property
     End Module
