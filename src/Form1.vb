@@ -9,13 +9,13 @@ Public Class Form1
     ''' </summary>
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         ProgressBar1.Increment(1)
-        If ProgressBar1.Value = "15" Then
+        If ProgressBar1.Value = 15 Then
             ' Showing then hiding the main form at tick 15 loads it early, so the final Show
             ' appears quickly.
             MainForm.Show()
             MainForm.Hide()
         End If
-        If ProgressBar1.Value = "100" Then
+        If ProgressBar1.Value = ProgressBar1.Maximum Then
             Me.Hide()
             Timer1.Stop()
             MainForm.Show()
